@@ -27,7 +27,8 @@ Public Class frmStatistics
     End Sub
 
     Private Sub btnCalculate_Click(sender As Object, e As EventArgs) Handles btnCalculate.Click
-        ' An empty list gives a zero-length array.
+        ' With no numbers there is nothing to calculate, so the outputs stay blank.
+        If lstNumber.Items.Count = 0 Then Exit Sub
         Dim dblArray(lstNumber.Items.Count - 1) As Double
         getNumbers(dblArray)
         calcStats(dblArray)

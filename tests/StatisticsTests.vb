@@ -45,17 +45,16 @@ Public Class StatisticsTests
     End Sub
 
     <Fact>
-    Public Sub CalculateTakesTheMiddleOfAnOddCountAndCopesWithAnEmptyList()
+    Public Sub CalculateTakesTheMiddleOfAnOddCountAndLeavesAnEmptyListBlank()
         Using form = OpenWindow("9", "2", "7")
             form.btnCalculate.PerformClick()
             Assert.Equal(7.0, CDbl(form.lblMedianOutput.Text))
         End Using
         Using form = OpenWindow()
             form.btnCalculate.PerformClick()
-            Assert.Equal(Double.NaN.ToString(), form.lblMeanOutput.Text)
-            Assert.Equal("0", form.lblMedianOutput.Text)
-            Assert.Equal("", form.lblLargestOutput.Text)
-            Assert.Equal("", form.lblSmallestOutput.Text)
+            For Each output In {form.lblLargestOutput, form.lblSmallestOutput, form.lblMeanOutput, form.lblMedianOutput}
+                Assert.Equal("", output.Text)
+            Next
         End Using
     End Sub
 
