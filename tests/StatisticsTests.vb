@@ -13,6 +13,12 @@ Public Class StatisticsTests
         Return form
     End Function
 
+    Private Shared Sub AssertOutputsBlank(form As frmStatistics)
+        For Each output In {form.lblLargestOutput, form.lblSmallestOutput, form.lblMeanOutput, form.lblMedianOutput}
+            Assert.Equal("", output.Text)
+        Next
+    End Sub
+
     <Fact>
     Public Sub StartShowsTheWindowAndEnterAdds()
         Using form = OpenWindow()
@@ -52,9 +58,7 @@ Public Class StatisticsTests
         End Using
         Using form = OpenWindow()
             form.btnCalculate.PerformClick()
-            For Each output In {form.lblLargestOutput, form.lblSmallestOutput, form.lblMeanOutput, form.lblMedianOutput}
-                Assert.Equal("", output.Text)
-            Next
+            AssertOutputsBlank(form)
         End Using
     End Sub
 
@@ -66,9 +70,7 @@ Public Class StatisticsTests
             form.btnClear.PerformClick()
             Assert.Empty(form.lstNumber.Items)
             Assert.Equal("", form.txtNumber.Text)
-            For Each output In {form.lblLargestOutput, form.lblSmallestOutput, form.lblMeanOutput, form.lblMedianOutput}
-                Assert.Equal("", output.Text)
-            Next
+            AssertOutputsBlank(form)
         End Using
     End Sub
 
