@@ -1,7 +1,7 @@
 Public Class frmStatistics
     Private MEAN As Double = 0
     Private MEDIAN As Double = 0
-    Private Sub frmMenu_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmStatistics_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         'set focus to the text box and set the name on the label
         txtNumber.Focus()
         lblLabel.Text = "Alex Sample CS115 C, Fall 2016"
@@ -22,7 +22,7 @@ Public Class frmStatistics
         txtNumber.Focus()
     End Sub
 
-    Private Sub ExitToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles mnuExit.Click
+    Private Sub mnuExit_Click(sender As Object, e As EventArgs) Handles mnuExit.Click
         Me.Close()
     End Sub
 
