@@ -115,12 +115,12 @@ Public Class frmStatistics
     Private Sub mnuRandomData_Click(sender As Object, e As EventArgs) Handles mnuRandomData.Click
         'creates random numbers
         Dim dGenerator As New Random
-        Dim count As Integer = 0
+        Dim intRandom As Integer = 0
         For i As Integer = 0 To 2
-            ' Assigning to an Integer rounds, so count is a whole number from -5000 to 5000.
-            count = dGenerator.NextDouble * 10000 - 5000
+            ' Assigning to an Integer rounds, so intRandom is a whole number from -5000 to 5000.
+            intRandom = dGenerator.NextDouble * 10000 - 5000
             ' Dividing by 10 gives tenths, and the multiplier is 0 to 4; 1234 with 3 gives 370.2.
-            Me.lstNumber.Items.Add(count / 10 * CInt(dGenerator.NextDouble * 4))
+            Me.lstNumber.Items.Add(intRandom / 10 * CInt(dGenerator.NextDouble * 4))
         Next
     End Sub
 End Class
